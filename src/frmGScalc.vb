@@ -161,6 +161,7 @@ Public Class frmGScalc
             lblBreakCrit.Show()
             lblCritBonus.Show()
             lblArtSkillMod.Show()
+            lblTypeAdv.Show()
 
             lblVersion.Show()
         ElseIf chkInfo.Checked = False Then
@@ -169,6 +170,7 @@ Public Class frmGScalc
             lblBreakCrit.Hide()
             lblCritBonus.Hide()
             lblArtSkillMod.Hide()
+            lblTypeAdv.Hide()
         End If
     End Sub
 

@@ -112,6 +112,18 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
+    Public Sub InfoHelpShowsAndHidesEveryHelpLabel()
+        Using form = ShownForm()
+            Dim labels = {form.lblVersion, form.lblNote, form.lblBreakCrit, form.lblTypeAdv,
+                form.lblCritBonus, form.lblArtSkillMod}
+            form.chkInfo.Checked = True
+            Assert.All(labels, Sub(label) Assert.True(label.Visible, label.Name))
+            form.chkInfo.Checked = False
+            Assert.All(labels, Sub(label) Assert.False(label.Visible, label.Name))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindow()
         Using form = ShownForm()
             form.btnExit.PerformClick()
