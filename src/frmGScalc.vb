@@ -6,11 +6,11 @@ Public Class frmGScalc
         Dim Calc As Decimal
 
         Try
-            ' If the text does not parse, the message is shown but atk stays 0, so the calculation
-            ' below still runs and lists 0.
+            ' If the text does not parse, the message is shown and nothing is listed.
             atk = CInt(txtAtk.Text)
         Catch ex As Exception
             MessageBox.Show("please enter a valid number")
+            Exit Sub
         End Try
 
         'games formula is to take the attack, divide by 10 then mult by this other bit.
@@ -56,9 +56,7 @@ Public Class frmGScalc
         Dim Skill_Mod As Double
         'updates variables
         Try
-            ' Parsing stops at the first bad field. That field and every later one keep their
-            ' declared defaults: 0, or 1 for Type_Advantage. An unparsed Skill_Mod of 0 makes the
-            ' final total 0.
+            ' Parsing stops at the first bad field: the message is shown and nothing is listed.
             Atk = CInt(txtAtk.Text)
             Tasmon_Number = CDec(txtTasmons.Text)
             Atk_Up = CDec(txtAttkUp.Text)
@@ -74,6 +72,8 @@ Public Class frmGScalc
             Skill_Mod = CDbl(txtSkillMod.Text)
 
         Catch ex As Exception
+            MessageBox.Show("please enter a valid number")
+            Exit Sub
         End Try
         '
         'Calculates attack Up

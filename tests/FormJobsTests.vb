@@ -1,4 +1,5 @@
 Imports grand_summoners_calculator
+Imports System.Windows.Forms
 Imports Xunit
 
 ' Each test drives the real window: the form is shown, its boxes are filled and its buttons
@@ -62,19 +63,21 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
-    Public Sub TotalAllKeepsDefaultsFromTheFirstBoxThatIsNotANumber()
-        Using form = ShownForm()
+    Public Sub TotalAllWarnsAndListsNothingWhenABoxIsNotANumber()
+        Using form = ShownForm(), closer As New Timer With {.Interval = 200}
+            Dim warnings = 0
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(open) open IsNot form).ToArray()
+                                            warnings += 1
+                                            dialog.Close()
+                                        Next
+                                    End Sub
             form.txtAtk.Text = "3500"
             form.txtType.Text = "strong"
-            form.txtDmgUp.Text = "0.5"
-            form.txtSkillMod.Text = "10"
+            closer.Start()
             form.btnTotal.PerformClick()
-            Dim listed = Lines(form)
-            Assert.Equal("350  - Total Attack w/ Bonus", listed(2))
-            Assert.Equal("Break:1 | Crit:1 | Type Bonus:1", listed(3))
-            Assert.Equal("DmgUp:    0 | ElemUp:    0", listed(6))
-            Assert.Equal("350.00- Damage After Modifiers", listed(11))
-            Assert.Equal("0.00 - Total skill/art/ta damage", listed(12))
+            Assert.Equal(1, warnings)
+            Assert.Empty(form.lstOutput.Items)
         End Using
     End Sub
 
